@@ -47,13 +47,14 @@ Public Class Form1
     Private Sub bw_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
         Dim worker As System.ComponentModel.BackgroundWorker = CType(sender, System.ComponentModel.BackgroundWorker)
         ' There are ten passes, each ending with a 500 ms sleep and a report of 10, 20, … 100
-        ' percent, so a scan always takes at least about 5 seconds. Every pass lists all seven
-        ' folders again.
+        ' percent, so a scan always takes at least about 5 seconds. Only the first pass lists the
+        ' seven folders, so each entry is listed once.
         For Progress As Integer = 1 To 10
             If bw.CancellationPending Then
                 e.Cancel = True
                 Exit Sub
             Else
+                If Progress = 1 Then
                 Try
                     ' The temp folder contributes top-level files only. The other six paths
                     ' contribute top-level subfolders only, and nothing is searched recursively.
@@ -108,6 +109,7 @@ Public Class Form1
                     End If
                 Catch ex As Exception
                 End Try
+                End If
                 System.Threading.Thread.Sleep(500)
                 bw.ReportProgress(Progress * 10)
             End If
@@ -217,10 +219,11 @@ Public Class Form1
         ' RunWorkerAsync.
         AddHandler bw.DoWork, AddressOf bw_DoWork
         AddHandler bw.RunWorkerCompleted, AddressOf bw_RunWorkerCompleted
+        ' The worker fills this form's lists from its own thread, so the check is off before it starts.
+        CheckForIllegalCrossThreadCalls = False
         If bw.IsBusy <> True Then
             bw.RunWorkerAsync()
         End If
-        CheckForIllegalCrossThreadCalls = False
     End Sub
 
 End Class
