@@ -260,7 +260,9 @@ Public Class Form2
                 ' the label, notice and timer below.
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
             downloadPath, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
-                    My.Computer.FileSystem.DeleteFile(foundFile, FileIO.UIOption.OnlyErrorDialogs,
+                    ' FileIO.FileSystem is what My.Computer.FileSystem hands on to; Mono's My.Computer
+                    ' version of this overload deletes a folder instead of the file.
+                    FileIO.FileSystem.DeleteFile(foundFile, FileIO.UIOption.OnlyErrorDialogs,
     FileIO.RecycleOption.DeletePermanently)
                 Next
                 Label7.Text = "0"
