@@ -305,7 +305,7 @@ Public Class Form2
         Dim uncproty = "Program Files (x86)"
         Dim uncprodatat = "ProgramData"
         Dim steampathtemp = "C:\Program Files (x86)\Steam\steamapps\temp"
-        Dim steampathworkshoptemp = "C:\Program Files (x86)\Steam\workshop\temp"
+        Dim steampathworkshoptemp = "C:\Program Files (x86)\Steam\steamapps\workshop\temp"
         Dim steampathtemp1 = "C:\Program Files (x86)\Temp"
         Dim steampathtemp2 = "C:\Program Files (x86)\Google\Update\Download"
         Dim steampathtemp3 = "C:\ProgramData\BlueStacks\Logs"
