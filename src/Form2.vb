@@ -446,36 +446,33 @@ Public Class Form2
         Dim Dir As New DirectoryInfo(tempFolderPath)
         Dim DirSize As Long = DirectorySize(Dir, True)
         Dim Dir2 As New DirectoryInfo(path2)
-        Dim Dir2Size As Long = DirectorySize(Dir, True)
+        Dim Dir2Size As Long = DirectorySize(Dir2, True)
         Dim Dir3 As New DirectoryInfo(path3)
-        Dim Dir3Size As Long = DirectorySize(Dir, True)
+        Dim Dir3Size As Long = DirectorySize(Dir3, True)
         Dim Dir4 As New DirectoryInfo(path4)
-        Dim Dir4Size As Long = DirectorySize(Dir, True)
+        Dim Dir4Size As Long = DirectorySize(Dir4, True)
         Dim Dir5 As New DirectoryInfo(path5)
-        Dim Dir5Size As Long = DirectorySize(Dir, True)
+        Dim Dir5Size As Long = DirectorySize(Dir5, True)
         Dim Dir6 As New DirectoryInfo(path6)
-        Dim Dir6Size As Long = DirectorySize(Dir, True)
+        Dim Dir6Size As Long = DirectorySize(Dir6, True)
         Dim Dir7 As New DirectoryInfo(path7)
-        Dim Dir7Size As Long = DirectorySize(Dir, True)
+        Dim Dir7Size As Long = DirectorySize(Dir7, True)
         Try
-            ' Each Long is passed through a string into an Integer. A folder total over
-            ' Integer.MaxValue (about 2 GB) throws OverflowException, which the outer Try catches,
-            ' so Label9 keeps its old text.
-            Dim Size1 As Integer = Convert.ToString(DirSize)
-            Dim Size2 As Integer = Convert.ToString(Dir2Size)
-            Dim Size3 As Integer = Convert.ToString(Dir3Size)
-            Dim Size4 As Integer = Convert.ToString(Dir4Size)
-            Dim Size5 As Integer = Convert.ToString(Dir5Size)
-            Dim Size6 As Integer = Convert.ToString(Dir6Size)
-            Dim Size7 As Integer = Convert.ToString(Dir7Size)
+            ' Each size stays a Long, so a location over 2 GB adds up like the others.
+            Dim Size1 As Long = Convert.ToString(DirSize)
+            Dim Size2 As Long = Convert.ToString(Dir2Size)
+            Dim Size3 As Long = Convert.ToString(Dir3Size)
+            Dim Size4 As Long = Convert.ToString(Dir4Size)
+            Dim Size5 As Long = Convert.ToString(Dir5Size)
+            Dim Size6 As Long = Convert.ToString(Dir6Size)
+            Dim Size7 As Long = Convert.ToString(Dir7Size)
             Try
                 Dim A As Decimal
-                ' Bytes are turned into MB, then divided by 5 and reduced by 17. For example,
-                ' 524,288,000 bytes gives 500 MB, then 100, then 83. Totals under 85 MB come out
-                ' negative.
-                Dim num1 As Double = Convert.ToString(Size1 + Size2 + Size3 + Size4 + Size5 + Size6 + Size7) / 1024 / 1024 / 5 - 17
+                ' Bytes are turned into MB and rounded to a whole number. For example,
+                ' 524,288,000 bytes gives 500 MB.
+                Dim num1 As Double = Convert.ToString(Size1 + Size2 + Size3 + Size4 + Size5 + Size6 + Size7) / 1024 / 1024
                 A = num1
-                Math.Round(A)
+                A = Math.Round(A)
                 Label9.Text = (A & " MB")
             Catch ex As Exception
 
@@ -485,10 +482,11 @@ Public Class Form2
         End Try
     End Sub
     ''' <summary>
-    ''' Sums file lengths, including all nested folders when includeSubDir is True. A missing or
-    ''' unreadable folder throws to the caller.
+    ''' Sums file lengths, including all nested folders when includeSubDir is True. A missing folder
+    ''' counts as nothing, as the scan skips it; an unreadable one throws to the caller.
     ''' </summary>
     Function DirectorySize(ByVal dinfo As DirectoryInfo, ByVal includeSubDir As Boolean) As Long
+        If Not dinfo.Exists Then Return 0
         ' Enumerate all the files
         Dim size As Long = (From file In dinfo.EnumerateFiles _
             Select file.Length).Sum
