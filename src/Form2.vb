@@ -56,6 +56,10 @@ Public Class Form2
     End Sub
     Public Sub reloadpathsdata()
         Label7.Text = "0"
+        ' A rescan shows what is there now, so what the last scan listed is cleared first.
+        For Each list In {list1, list2, list3, list4, list5, list6, list7, ListBox1}
+            list.Items.Clear()
+        Next
 
         Try
             ' The temp folder contributes files, while every other location contributes only its
@@ -135,8 +139,6 @@ Public Class Form2
         ' Counts the immediate subfolders found across the five program locations.
         Label5.Text = (list3.Items.Count + list4.Items.Count + list5.Items.Count + list6.Items.Count + list7.Items.Count)
         Try ' add paths in gui
-            ' Nothing here clears list1 to list7 or ListBox1, so each call appends to what earlier
-            ' calls added.
             If list1.Items.Count <> 0 Then
                 For Each var In list1.Items
                     ListBox1.Items.Add(var)
