@@ -1,8 +1,8 @@
 Imports Raven_Cleanup
 
 ''' <summary>
-''' Lays out fresh junk locations, then starts the program as its own start does (My.Application
-''' on a thread of its own) and waits for Form2. The Windows locations are folders named with their
+''' Lays out fresh junk locations, then starts the program as its own start does (a new
+''' My.MyApplication run) and waits for Form2. The Windows locations are folders named with their
 ''' Windows names in the working directory; the trash lives under XDG_DATA_HOME.
 ''' </summary>
 Friend NotInheritable Class RunningApp
@@ -16,7 +16,20 @@ Friend NotInheritable Class RunningApp
     Public ReadOnly Temp As String = Path.GetTempPath()
     Public ReadOnly TrashFiles As String
     Public Form2 As Form2
-    Private ui As Thread
+    Private ReadOnly ended As New ManualResetEventSlim()
+
+    ' Mono hands every posted callback to the first thread that ran a form, so all runs share one.
+    Private Shared ReadOnly runs As New System.Collections.Concurrent.BlockingCollection(Of Action)
+
+    Shared Sub New()
+        Dim ui As New Thread(Sub()
+                                 For Each run In runs.GetConsumingEnumerable()
+                                     run()
+                                 Next
+                             End Sub) With {.IsBackground = True}
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.Start()
+    End Sub
 
     Public Sub New()
         Assert.Contains("AppData", Temp) ' Clean Junk Files empties this folder: never a real one.
@@ -46,9 +59,14 @@ Friend NotInheritable Class RunningApp
     End Sub
 
     Public Sub Start()
-        ui = New Thread(Sub() Global.Raven_Cleanup.My.MyProject.Application.Run(New String() {}))
-        ui.SetApartmentState(ApartmentState.STA)
-        ui.Start()
+        runs.Add(Sub()
+                     Try
+                         Dim program As New Global.Raven_Cleanup.My.MyApplication()
+                         program.Run(New String() {})
+                     Finally
+                         ended.Set()
+                     End Try
+                 End Sub)
         WaitUntil(Function()
                       Form2 = Application.OpenForms.OfType(Of Form2)().FirstOrDefault()
                       Return Form2 IsNot Nothing AndAlso Form2.IsHandleCreated AndAlso
@@ -77,7 +95,8 @@ Friend NotInheritable Class RunningApp
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Form2 IsNot Nothing Then OnUi(Sub() Form2.Close())
-        If ui IsNot Nothing Then Assert.True(ui.Join(10000), "the program did not end once its forms closed")
+        If Form2 Is Nothing Then Return
+        OnUi(Sub() Form2.Close())
+        Assert.True(ended.Wait(10000), "the program did not end once its forms closed")
     End Sub
 End Class
