@@ -19,7 +19,8 @@ Public Class XylosTabControl
         g.Clear(Color.White)
         Dim headerWidth = ItemSize.Height
         Using strip As New SolidBrush(Color.FromArgb(246, 246, 246)), line As New Pen(Color.FromArgb(225, 225, 225)),
-              mark As New SolidBrush(Color.FromArgb(23, 148, 208)), text As New SolidBrush(Color.FromArgb(124, 133, 142))
+              mark As New SolidBrush(Color.FromArgb(23, 148, 208)), text As New SolidBrush(Color.FromArgb(124, 133, 142)),
+              format As New StringFormat With {.LineAlignment = StringAlignment.Center}
             g.FillRectangle(strip, 0, 0, headerWidth + 4, Height)
             g.DrawLine(line, headerWidth + 3, 0, headerWidth + 3, Height)
             For i = 0 To TabCount - 1
@@ -36,9 +37,7 @@ Public Class XylosTabControl
                     textLeft += 26
                 End If
                 Dim textArea As New RectangleF(textLeft, header.Y, header.Right - textLeft, header.Height)
-                Using format As New StringFormat With {.LineAlignment = StringAlignment.Center}
-                    g.DrawString(page.Text, Font, If(i = SelectedIndex, mark, text), textArea, format)
-                End Using
+                g.DrawString(page.Text, Font, If(i = SelectedIndex, mark, text), textArea, format)
             Next
         End Using
     End Sub
