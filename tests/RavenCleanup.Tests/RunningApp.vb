@@ -17,6 +17,7 @@ Friend NotInheritable Class RunningApp
     Public ReadOnly TrashFiles As String
     Public Form2 As Form2
     Private ReadOnly ended As New ManualResetEventSlim()
+    Private ReadOnly locked As New List(Of String)
 
     ' Mono hands every posted callback to the first thread that ran a form, so all runs share one.
     Private Shared ReadOnly runs As New System.Collections.Concurrent.BlockingCollection(Of Action)
@@ -58,6 +59,16 @@ Friend NotInheritable Class RunningApp
         Next
     End Sub
 
+    ''' <summary>Sets a folder's permission bits until the run ends; the tests run without root's right to pass them.</summary>
+    Public Sub Lock(folder As String, mode As Integer)
+        locked.Add(folder)
+        chmod(folder, mode)
+    End Sub
+
+    <System.Runtime.InteropServices.DllImport("libc")>
+    Private Shared Function chmod(path As String, mode As Integer) As Integer
+    End Function
+
     Public Sub Start()
         runs.Add(Sub()
                      Try
@@ -95,6 +106,9 @@ Friend NotInheritable Class RunningApp
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        For Each folder In locked
+            chmod(folder, &O755)
+        Next
         If Form2 Is Nothing Then Return
         OnUi(Sub() Form2.Close())
         Assert.True(ended.Wait(10000), "the program did not end once its forms closed")
