@@ -484,11 +484,12 @@ Public Class Form2
         End Try
     End Sub
     ''' <summary>
-    ''' Sums file lengths, including all nested folders when includeSubDir is True. A missing folder
-    ''' counts as nothing, as the scan skips it; an unreadable one throws to the caller.
+    ''' Sums file lengths, including all nested folders when includeSubDir is True. A missing or
+    ''' unreadable folder counts as nothing, as the scan skips it.
     ''' </summary>
     Function DirectorySize(ByVal dinfo As DirectoryInfo, ByVal includeSubDir As Boolean) As Long
         If Not dinfo.Exists Then Return 0
+        Try
         ' Enumerate all the files
         Dim size As Long = (From file In dinfo.EnumerateFiles _
             Select file.Length).Sum
@@ -502,6 +503,9 @@ Public Class Form2
         End If
 
         Return size
+        Catch ex As Exception
+            Return 0
+        End Try
     End Function
 
     ''' <summary>

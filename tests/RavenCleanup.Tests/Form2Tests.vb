@@ -60,8 +60,11 @@ Public Class Form2Tests
     <Fact>
     Public Sub DetailsTabAddsUpEachLocationInWholeMegabytes()
         Using app As New RunningApp()
-            ' A sparse file over 2 GB in temp, 2 MB under Steam's temp, the other locations missing.
+            ' A sparse file over 2 GB in temp beside a folder that cannot be read, 2 MB under Steam's
+            ' temp, the other locations missing.
             RunningApp.Make(app.Temp, 3L * 1024 * 1024 * 1024, "huge.tmp")
+            RunningApp.Make(app.Temp, 1024 * 1024, "locked/hidden.bin")
+            app.Lock(Path.Combine(app.Temp, "locked"), 0)
             RunningApp.Make(RunningApp.SteamTemp, 1024 * 1024, "x/one.bin", "x/deeper/two.bin")
             app.Start()
             Dim form2 = app.Form2
