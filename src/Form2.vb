@@ -257,15 +257,17 @@ Public Class Form2
         Try
             Dim downloadPath As String = "C:\Windows\SoftwareDistribution\Download\"
             If System.IO.Directory.Exists(downloadPath) = True Then
-                ' Files are deleted permanently, not moved to the recycle bin. The Try wraps the
-                ' whole loop, so the first exception leaves the remaining files in place and skips
-                ' the label, notice and timer below.
+                ' Files are deleted permanently, not moved to the recycle bin. Each file has its own
+                ' Try, so a locked file stays and the rest, the label, notice and timer still follow.
                 For Each foundFile As String In My.Computer.FileSystem.GetFiles(
             downloadPath, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
+                    Try
                     ' FileIO.FileSystem is what My.Computer.FileSystem hands on to; Mono's My.Computer
                     ' version of this overload deletes a folder instead of the file.
                     FileIO.FileSystem.DeleteFile(foundFile, FileIO.UIOption.OnlyErrorDialogs,
     FileIO.RecycleOption.DeletePermanently)
+                    Catch ex As Exception
+                    End Try
                 Next
                 Label7.Text = "0"
                 XylosNotice1.Visible = True

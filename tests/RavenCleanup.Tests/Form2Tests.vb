@@ -4,14 +4,15 @@ Public Class Form2Tests
     Public Sub CleanJunkFilesEmptiesTempAndUpdateDownloadsAndShowsTheNoticeWhileTheBarFills()
         Using app As New RunningApp()
             RunningApp.Make(app.Temp, 1, "a.tmp", "sub/inner.tmp")
-            RunningApp.Make(RunningApp.Download, 1, "update/part.cab")
+            RunningApp.Make(RunningApp.Download, 1, "update/part.cab", "locked/kept.cab")
+            app.Lock(Path.Combine(RunningApp.Download, "locked"), &O555) ' its file cannot be deleted
             RunningApp.Make(RunningApp.SteamTemp, 1, "x/")
             app.Start()
             Dim form2 = app.Form2
 
             app.OnUi(Sub() form2.MaterialRaisedButton1.PerformClick())
             Assert.Empty(Directory.GetFileSystemEntries(app.Temp))
-            Assert.Empty(Directory.GetFiles(RunningApp.Download, "*", SearchOption.AllDirectories))
+            Assert.Equal({Path.Combine(RunningApp.Download, "locked", "kept.cab")}, Directory.GetFiles(RunningApp.Download, "*", SearchOption.AllDirectories))
             Assert.Equal({Path.Combine(RunningApp.SteamTemp, "x")}, app.Entries())
             Assert.Equal("0", app.OnUi(Function() form2.Label7.Text))
             Assert.True(app.OnUi(Function() form2.XylosNotice1.Visible AndAlso form2.Timer1.Enabled))
