@@ -364,6 +364,8 @@ Public Class Form2
 
         ' Reset regardless of how many folders were actually emptied.
         Label5.Text = "0"
+        ' As in Button1, the notice shows while the timer fills the bar.
+        XylosNotice1.Visible = True
         Timer1.Start()
     End Sub
 

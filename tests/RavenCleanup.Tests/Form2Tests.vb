@@ -55,6 +55,9 @@ Public Class Form2Tests
             Next
             Assert.Equal({Path.Combine(app.Temp, "a.tmp")}, app.Entries())
             Assert.Equal("0", app.OnUi(Function() form2.Label5.Text))
+            Assert.True(app.OnUi(Function() form2.XylosNotice1.Visible AndAlso form2.Timer1.Enabled))
+            RunningApp.WaitUntil(Function() Not app.OnUi(Function() form2.Timer1.Enabled))
+            Assert.False(app.OnUi(Function() form2.XylosNotice1.Visible))
         End Using
     End Sub
 
