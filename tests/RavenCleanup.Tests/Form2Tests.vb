@@ -15,10 +15,7 @@ Public Class Form2Tests
             Assert.Equal({Path.Combine(RunningApp.Download, "locked", "kept.cab")}, Directory.GetFiles(RunningApp.Download, "*", SearchOption.AllDirectories))
             Assert.Equal({Path.Combine(RunningApp.SteamTemp, "x")}, app.Entries())
             Assert.Equal("0", app.OnUi(Function() form2.Label7.Text))
-            Assert.True(app.OnUi(Function() form2.XylosNotice1.Visible AndAlso form2.Timer1.Enabled))
-
-            RunningApp.WaitUntil(Function() Not app.OnUi(Function() form2.Timer1.Enabled))
-            Assert.False(app.OnUi(Function() form2.XylosNotice1.Visible))
+            app.AssertNoticeShowsUntilTheBarFills()
         End Using
     End Sub
 
@@ -55,9 +52,7 @@ Public Class Form2Tests
             Next
             Assert.Equal({Path.Combine(app.Temp, "a.tmp")}, app.Entries())
             Assert.Equal("0", app.OnUi(Function() form2.Label5.Text))
-            Assert.True(app.OnUi(Function() form2.XylosNotice1.Visible AndAlso form2.Timer1.Enabled))
-            RunningApp.WaitUntil(Function() Not app.OnUi(Function() form2.Timer1.Enabled))
-            Assert.False(app.OnUi(Function() form2.XylosNotice1.Visible))
+            app.AssertNoticeShowsUntilTheBarFills()
         End Using
     End Sub
 

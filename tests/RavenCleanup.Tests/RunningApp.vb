@@ -101,6 +101,13 @@ Friend NotInheritable Class RunningApp
         Loop
     End Sub
 
+    ''' <summary>After a clean, the notice shows while the timer fills the bar, then both stop.</summary>
+    Public Sub AssertNoticeShowsUntilTheBarFills()
+        Assert.True(OnUi(Function() Form2.XylosNotice1.Visible AndAlso Form2.Timer1.Enabled))
+        WaitUntil(Function() Not OnUi(Function() Form2.Timer1.Enabled))
+        Assert.False(OnUi(Function() Form2.XylosNotice1.Visible))
+    End Sub
+
     Public Function Entries() As String()
         Return OnUi(Function() Form2.ListBox1.Items.Cast(Of Object).Select(Function(item) item.ToString()).ToArray())
     End Function
