@@ -45,7 +45,6 @@ Public Class Form1
     ''' unreadable folder only leaves its own list empty and the rest are still scanned.
     ''' </summary>
     Private Sub bw_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
-        Dim worker As System.ComponentModel.BackgroundWorker = CType(sender, System.ComponentModel.BackgroundWorker)
         ' There are ten passes, each ending with a 500 ms sleep and a report of 10, 20, … 100
         ' percent, so a scan always takes at least about 5 seconds. Only the first pass lists the
         ' seven folders, so each entry is listed once.
@@ -193,9 +192,6 @@ Public Class Form1
                         Form2.ListBox1.Items.Add(item)
                     Next
                 End If
-            Catch ex As Exception
-            End Try
-            Try
             Catch ex As Exception
             End Try
             Form2.Visible = True
