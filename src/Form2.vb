@@ -29,7 +29,6 @@ Public Class Form2
             skinManager.Theme = MaterialSkinManager.Themes.LIGHT
             skinManager.ColorScheme = New ColorScheme(Primary.Blue800, Primary.Blue900, Primary.Blue500, Accent.LightBlue200, TextShade.WHITE)
         Catch ex As Exception
-            ' pass
         End Try
 
     End Sub
@@ -238,7 +237,6 @@ Public Class Form2
     Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         Dim appdata = "AppData"
         Dim softdist = "SoftwareDistribution"
-        Dim softdist1 = ""
         Try
             deleteallfilesandfolders(Path.GetTempPath)
             ' After the files are gone, each top-level temp folder is deleted recursively. Folders
@@ -305,14 +303,13 @@ Public Class Form2
     End Sub
 
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button3.Click
-        Dim skiptoken = ""
-        Dim uncproty = "Program Files (x86)"
-        Dim uncprodatat = "ProgramData"
+        Dim programFilesX86 = "Program Files (x86)"
+        Dim programData = "ProgramData"
         Dim steampathtemp = "C:\Program Files (x86)\Steam\steamapps\temp"
         Dim steampathworkshoptemp = "C:\Program Files (x86)\Steam\steamapps\workshop\temp"
-        Dim steampathtemp1 = "C:\Program Files (x86)\Temp"
-        Dim steampathtemp2 = "C:\Program Files (x86)\Google\Update\Download"
-        Dim steampathtemp3 = "C:\ProgramData\BlueStacks\Logs"
+        Dim programFilesTemp = "C:\Program Files (x86)\Temp"
+        Dim googleUpdateDownload = "C:\Program Files (x86)\Google\Update\Download"
+        Dim blueStacksLogs = "C:\ProgramData\BlueStacks\Logs"
         Try
             ' Each location has its own Try so a failure in one does not skip the others.
             deleteallfilesandfolders(steampathtemp)
@@ -325,24 +322,24 @@ Public Class Form2
 
         End Try
         Try
-            deleteallfilesandfolders(steampathtemp1)
+            deleteallfilesandfolders(programFilesTemp)
         Catch ex As Exception
 
         End Try
         Try
-            deleteallfilesandfolders(steampathtemp2)
+            deleteallfilesandfolders(googleUpdateDownload)
         Catch ex As Exception
 
         End Try
         Try
-            deleteallfilesandfolders(steampathtemp3)
+            deleteallfilesandfolders(blueStacksLogs)
         Catch ex As Exception
 
         End Try
         ' Entries under "Program Files (x86)" are removed bottom-up for the same reason as in
         ' Button1.
         For i As Integer = ListBox1.Items.Count - 1 To 0 Step -1
-            If ListBox1.Items(i).ToString().Contains(uncproty) Then
+            If ListBox1.Items(i).ToString().Contains(programFilesX86) Then
                 Try
                 ListBox1.Items.RemoveAt(i)
                 Catch ex As Exception
@@ -353,7 +350,7 @@ Public Class Form2
 
         ' A second pass drops "ProgramData" entries.
         For i1 As Integer = ListBox1.Items.Count - 1 To 0 Step -1
-            If ListBox1.Items(i1).ToString().Contains(uncprodatat) Then
+            If ListBox1.Items(i1).ToString().Contains(programData) Then
                 Try
                     ListBox1.Items.RemoveAt(i1)
                 Catch ex As Exception
