@@ -63,18 +63,16 @@ Public Class Form2
         Try
             ' The temp folder contributes files, while every other location contributes only its
             ' immediate subfolders. The counts therefore mix files and folders.
-            Dim filesSourceDir() As String = System.IO.Directory.GetFiles(tempFolderPath)
-            For Each counter As String In filesSourceDir
-                list1.Items.Add(counter)
+            For Each entry As String In System.IO.Directory.GetFiles(tempFolderPath)
+                list1.Items.Add(entry)
             Next
 
         Catch ex As Exception
 
         End Try
         Try
-            Dim filesSourceDir() As String = System.IO.Directory.GetDirectories(path2)
-            For Each counter As String In filesSourceDir
-                list2.Items.Add(counter)
+            For Each entry As String In System.IO.Directory.GetDirectories(path2)
+                list2.Items.Add(entry)
             Next
         Catch ex As Exception
 
@@ -82,9 +80,8 @@ Public Class Form2
 
         Try
             If System.IO.Directory.Exists(path3) Then
-                Dim filesSourceDir() As String = System.IO.Directory.GetDirectories(path3)
-                For Each counter As String In filesSourceDir
-                    list3.Items.Add(counter)
+                For Each entry As String In System.IO.Directory.GetDirectories(path3)
+                    list3.Items.Add(entry)
                 Next
             End If
         Catch ex As Exception
@@ -92,9 +89,8 @@ Public Class Form2
         End Try
         Try
             If System.IO.Directory.Exists(path4) Then
-                Dim filesSourceDir() As String = System.IO.Directory.GetDirectories(path4)
-                For Each counter As String In filesSourceDir
-                    list4.Items.Add(counter)
+                For Each entry As String In System.IO.Directory.GetDirectories(path4)
+                    list4.Items.Add(entry)
                 Next
             End If
         Catch ex As Exception
@@ -102,9 +98,8 @@ Public Class Form2
         End Try
         Try
             If System.IO.Directory.Exists(path5) Then
-                Dim filesSourceDir() As String = System.IO.Directory.GetDirectories(path5)
-                For Each counter As String In filesSourceDir
-                    list5.Items.Add(counter)
+                For Each entry As String In System.IO.Directory.GetDirectories(path5)
+                    list5.Items.Add(entry)
                 Next
             End If
         Catch ex As Exception
@@ -112,9 +107,8 @@ Public Class Form2
         End Try
         Try
             If System.IO.Directory.Exists(path6) Then
-                Dim filesSourceDir() As String = System.IO.Directory.GetDirectories(path6)
-                For Each counter As String In filesSourceDir
-                    list6.Items.Add(counter)
+                For Each entry As String In System.IO.Directory.GetDirectories(path6)
+                    list6.Items.Add(entry)
                 Next
             End If
         Catch ex As Exception
@@ -122,16 +116,14 @@ Public Class Form2
         End Try
         Try
             If System.IO.Directory.Exists(path7) Then
-                Dim filesSourceDir() As String = System.IO.Directory.GetDirectories(path7)
-                For Each counter As String In filesSourceDir
-                    list7.Items.Add(counter)
+                For Each entry As String In System.IO.Directory.GetDirectories(path7)
+                    list7.Items.Add(entry)
                 Next
             End If
         Catch ex As Exception
 
         End Try
 
-        Label7.Text = "0"
         ' For example, 12 temp files and 3 download subfolders show "15".
         Label7.Text = (list1.Items.Count + (list2.Items.Count))
 
@@ -139,8 +131,8 @@ Public Class Form2
         Label5.Text = (list3.Items.Count + list4.Items.Count + list5.Items.Count + list6.Items.Count + list7.Items.Count)
         Try ' add paths in gui
             If list1.Items.Count <> 0 Then
-                For Each var In list1.Items
-                    ListBox1.Items.Add(var)
+                For Each item In list1.Items
+                    ListBox1.Items.Add(item)
                 Next
             End If
         Catch ex As Exception
@@ -148,8 +140,8 @@ Public Class Form2
         End Try
         Try
             If list2.Items.Count <> 0 Then
-                For Each var In list2.Items
-                    ListBox1.Items.Add(var)
+                For Each item In list2.Items
+                    ListBox1.Items.Add(item)
                 Next
             End If
         Catch ex As Exception
@@ -157,8 +149,8 @@ Public Class Form2
         End Try
         Try
             If list3.Items.Count <> 0 Then
-                For Each var In list3.Items
-                    ListBox1.Items.Add(var)
+                For Each item In list3.Items
+                    ListBox1.Items.Add(item)
                 Next
             End If
         Catch ex As Exception
@@ -166,8 +158,8 @@ Public Class Form2
         End Try
         Try
             If list4.Items.Count <> 0 Then
-                For Each var In list4.Items
-                    ListBox1.Items.Add(var)
+                For Each item In list4.Items
+                    ListBox1.Items.Add(item)
                 Next
             End If
         Catch ex As Exception
@@ -175,8 +167,8 @@ Public Class Form2
         End Try
         Try
             If list5.Items.Count <> 0 Then
-                For Each var In list5.Items
-                    ListBox1.Items.Add(var)
+                For Each item In list5.Items
+                    ListBox1.Items.Add(item)
                 Next
             End If
         Catch ex As Exception
@@ -184,8 +176,8 @@ Public Class Form2
         End Try
         Try
             If list6.Items.Count <> 0 Then
-                For Each var In list6.Items
-                    ListBox1.Items.Add(var)
+                For Each item In list6.Items
+                    ListBox1.Items.Add(item)
                 Next
             End If
         Catch ex As Exception
@@ -194,8 +186,8 @@ Public Class Form2
 
         Try
             If list7.Items.Count <> 0 Then
-                For Each var In list7.Items
-                    ListBox1.Items.Add(var)
+                For Each item In list7.Items
+                    ListBox1.Items.Add(item)
                 Next
             End If
         Catch ex As Exception
