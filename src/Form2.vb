@@ -453,25 +453,10 @@ Public Class Form2
         Dim Dir7 As New DirectoryInfo(path7)
         Dim Dir7Size As Long = DirectorySize(Dir7, True)
         Try
-            ' Each size stays a Long, so a location over 2 GB adds up like the others.
-            Dim Size1 As Long = Convert.ToString(DirSize)
-            Dim Size2 As Long = Convert.ToString(Dir2Size)
-            Dim Size3 As Long = Convert.ToString(Dir3Size)
-            Dim Size4 As Long = Convert.ToString(Dir4Size)
-            Dim Size5 As Long = Convert.ToString(Dir5Size)
-            Dim Size6 As Long = Convert.ToString(Dir6Size)
-            Dim Size7 As Long = Convert.ToString(Dir7Size)
-            Try
-                Dim A As Decimal
-                ' Bytes are turned into MB and rounded to a whole number. For example,
-                ' 524,288,000 bytes gives 500 MB.
-                Dim num1 As Double = Convert.ToString(Size1 + Size2 + Size3 + Size4 + Size5 + Size6 + Size7) / 1024 / 1024
-                A = num1
-                A = Math.Round(A)
-                Label9.Text = (A & " MB")
-            Catch ex As Exception
-
-            End Try
+            ' Each size is a Long, so a location over 2 GB adds up like the others. Bytes are
+            ' turned into MB and rounded to a whole number. For example, 524,288,000 bytes gives 500 MB.
+            Dim megabytes As Decimal = (DirSize + Dir2Size + Dir3Size + Dir4Size + Dir5Size + Dir6Size + Dir7Size) / 1024 / 1024
+            Label9.Text = (Math.Round(megabytes) & " MB")
         Catch ex As Exception
 
         End Try
