@@ -386,12 +386,9 @@ Public Class Form2
     Private Declare Function SHUpdateRecycleBinIcon Lib "shell32.dll" () As Integer
 
     Private Sub EmptyRecycleBin()
-        Dim i As Integer = Me.Handle.ToInt32()
-        Dim s As String = ""
-
         ' The flags are distinct bits, so adding them equals Or: 1 + 4 = 5. No confirmation and no
         ' sound. The progress UI still shows because SHERB_NOPROGRESSUI is not passed.
-        SHEmptyRecycleBin(i, s, SHERB_NOCONFIRMATION + SHERB_NOSOUND)
+        SHEmptyRecycleBin(Me.Handle.ToInt32(), "", SHERB_NOCONFIRMATION + SHERB_NOSOUND)
         SHUpdateRecycleBinIcon()
     End Sub
     Private Sub MaterialRaisedButton1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MaterialRaisedButton1.Click
@@ -414,18 +411,18 @@ Public Class Form2
             XylosProgressBar1.Value += 5
             If ListBox1.Items.Count = 0 Then
                 ListBox1.Items.Add("There is no more junk to clean!")
-                Label11.Text = 0
+                Label11.Text = "0"
             End If
         Else
             XylosNotice1.Visible = False
-            XylosProgressBar1.Value = "0"
+            XylosProgressBar1.Value = 0
             Timer1.Stop()
         End If
         ' When the bar is full the notice is hidden and the timer stops. Otherwise the notice is
         ' forced back on, whatever the branch above did.
         If XylosProgressBar1.Value = XylosProgressBar1.Maximum Then
             XylosNotice1.Visible = False
-            XylosProgressBar1.Value = "0"
+            XylosProgressBar1.Value = 0
             Timer1.Stop()
         Else
             XylosNotice1.Visible = True
