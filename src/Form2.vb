@@ -463,7 +463,6 @@ Public Class Form2
     ''' unreadable folder counts as nothing, as the scan skips it.
     ''' </summary>
     Function DirectorySize(ByVal dinfo As DirectoryInfo, ByVal includeSubDir As Boolean) As Long
-        If Not dinfo.Exists Then Return 0
         Try
         ' Enumerate all the files
         Dim size As Long = (From file In dinfo.EnumerateFiles _
